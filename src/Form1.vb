@@ -1,0 +1,109 @@
+Imports System
+Imports System.ComponentModel
+Imports System.Drawing
+Imports System.Drawing.Drawing2D
+Imports System.Drawing.Printing
+Imports System.Runtime
+Imports System.Runtime.InteropServices
+Imports System.Windows.Forms
+Imports System.Windows.Forms.Design
+Imports System.Windows.Forms.VisualStyles.VisualStyleElement
+Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Button
+Imports System.Windows.Forms.VisualStyles.VisualStyleElement.ProgressBar
+Imports System.Media
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports System.Runtime.Serialization.Formatters
+Imports System.Array
+Imports System.Windows.Forms.DataVisualization.Charting
+
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Dim memoryImage As Bitmap
+
+    ''' <summary>
+    ''' UInt32 fields start at 0 and cannot go negative. A subtraction that would go below zero
+    ''' raises OverflowException under the default checked arithmetic.
+    ''' </summary>
+    Dim data As UInt32
+    Dim bW As UInt32
+    Dim rxSize As UInt32
+    Dim txSize As UInt32
+    Dim ftStatus As Byte
+
+    Dim ConnectTimerCnt As Byte
+
+    Public CalibrateGear As Byte
+
+#Region "IgnitionControls"
+
+    ''' <summary>
+    ''' Twelve is two ignition maps times three TPS bands times an Rpm and an Angle curve, which
+    ''' matches the twelve ClassDrawMap fields below.
+    ''' </summary>
+    Public Const NrOfIgnControls As Int32 = 12
+
+    ''' <summary>
+    ''' Each TPS band is a pair of curves, Rpm and Angle, declared next to each other. Both maps
+    ''' list Tps3 first.
+    ''' </summary>
+    Public Ign1Tps3Rpm As ClassDrawMap
+    Public Ign1Tps2Rpm As ClassDrawMap
+    Public Ign1Tps1Rpm As ClassDrawMap
+    Public Ign1Tps3Angle As ClassDrawMap
+    Public Ign1Tps2Angle As ClassDrawMap
+    Public Ign1Tps1Angle As ClassDrawMap
+
+    Public Ign2Tps3Rpm As ClassDrawMap
+    Public Ign2Tps2Rpm As ClassDrawMap
+    Public Ign2Tps1Rpm As ClassDrawMap
+    Public Ign2Tps3Angle As ClassDrawMap
+    Public Ign2Tps2Angle As ClassDrawMap
+    Public Ign2Tps1Angle As ClassDrawMap
+
+#End Region
+
+Public Const NrOfPvControls As Int32 = 8
+
+#Region "PVControls"
+
+    ''' <summary>
+    ''' Five power-valve maps, each an Rpm and Angle pair. They line up with CheckBoxPvMap1 to
+    ''' CheckBoxPvMap5 and PvMap1Points to PvMap5Points.
+    ''' </summary>
+    Public Pv1Rpm As ClassDrawMap
+    Public Pv1Angle As ClassDrawMap
+    Public Pv2Rpm As ClassDrawMap
+    Public Pv2Angle As ClassDrawMap
+    Public Pv3Rpm As ClassDrawMap
+    Public Pv3Angle As ClassDrawMap
+    Public Pv4Rpm As ClassDrawMap
+    Public Pv4Angle As ClassDrawMap
+    Public Pv5Rpm As ClassDrawMap
+    Public Pv5Angle As ClassDrawMap
+
+#End Region
+
+Public Const NrOfSolControls As Int32 = 8
+
+#Region "SolenoidControls"
+
+    ''' <summary>
+    ''' Three solenoid TPS bands, each an Rpm and Pw pair. They line up with CheckBoxSol1 to
+    ''' CheckBoxSol3 and GroupBoxSolenoidTps1 to GroupBoxSolenoidTps3.
+    ''' </summary>
+    Public SolTps3Rpm As ClassDrawMap
+    Public SolTps3Pw As ClassDrawMap
+    Public SolTps2Rpm As ClassDrawMap
+    Public SolTps2Pw As ClassDrawMap
+    Public SolTps1Rpm As ClassDrawMap
+    Public SolTps1Pw As ClassDrawMap
+
+#End Region
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+End Class
