@@ -1,0 +1,11 @@
+Public Class FormAbout
+
+    Private Sub FormAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LabelVersion.Text = "Version " & Application.ProductVersion
+    End Sub
+
+    Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
+        Me.Close()
+    End Sub
+
+End Class
