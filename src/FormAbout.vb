@@ -1,7 +1,7 @@
 Public Class FormAbout
 
     Private Sub FormAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        LabelVersion.Text = "Version " & Application.ProductVersion
+        LabelVersion.Text = "Version " & My.Application.Info.Version.ToString()
     End Sub
 
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click

@@ -1,0 +1,49 @@
+Imports System.IO
+Imports System.Threading
+
+' The tests share the FTD2XX stand-in and the link's state: they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Starts the main window as the program does and lets its timers run.</summary>
+Module FormDriver
+
+    ''' <summary>A new main window (Form1's default instance), shown, with Timer1 run until it has found the product.</summary>
+    Function StartForm1(Optional ByVal WaitForProduct As Boolean = True) As Form1
+        Environment.SetEnvironmentVariable("FTD2XX_STUB_ABSENT", Nothing)
+        Environment.SetEnvironmentVariable("FTD2XX_STUB_SENSORS", Nothing)
+        Global.DalveLin.My.MyProject.Forms.Form1 = Nothing
+        ftConnectStatus = 0
+        avrConnectStatus = 0
+        Dim Main As Form1 = Global.DalveLin.My.MyProject.Forms.Form1
+        Main.Show()
+        If WaitForProduct Then WaitFor(Function() Main.ButtonRead.Enabled)
+        Return Main
+    End Function
+
+    ''' <summary>Runs the message loop until Condition holds; fails after five seconds.</summary>
+    Sub WaitFor(ByVal Condition As Func(Of Boolean))
+        Dim Timeout As DateTime = DateTime.Now.AddSeconds(5)
+        Do Until Condition()
+            If DateTime.Now > Timeout Then Throw New TimeoutException("The window did not get there in time.")
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>Runs the message loop for a while, so that timers tick.</summary>
+    Sub Pump(ByVal Milliseconds As Integer)
+        Dim Until As DateTime = DateTime.Now.AddMilliseconds(Milliseconds)
+        Do While DateTime.Now < Until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>A sensors file for the stand-in: rpm and TPS reading.</summary>
+    Sub SetSensors(ByVal Rpm As Integer, ByVal TpsReading As Integer)
+        Dim Path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "dalvelin-sensors.txt")
+        File.WriteAllText(Path, Rpm & " " & TpsReading)
+        Environment.SetEnvironmentVariable("FTD2XX_STUB_SENSORS", Path)
+    End Sub
+
+End Module
