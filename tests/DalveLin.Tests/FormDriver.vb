@@ -39,6 +39,19 @@ Module FormDriver
         Loop
     End Sub
 
+    ''' <summary>What Action writes to standard error (the stand-in's log of commands).</summary>
+    Function StandardErrorOf(ByVal Action As Action) As String
+        Dim Log As New StringWriter
+        Dim StandardError As TextWriter = Console.Error
+        Console.SetError(Log)
+        Try
+            Action()
+        Finally
+            Console.SetError(StandardError)
+        End Try
+        Return Log.ToString()
+    End Function
+
     ''' <summary>A sensors file for the stand-in: rpm and TPS reading.</summary>
     Sub SetSensors(ByVal Rpm As Integer, ByVal TpsReading As Integer)
         Dim Path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "dalvelin-sensors.txt")

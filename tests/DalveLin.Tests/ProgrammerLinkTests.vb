@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class ProgrammerLinkTests
 
     <Fact>
@@ -32,19 +30,12 @@ Public Class ProgrammerLinkTests
     <Fact>
     Sub ProgramWritesTheCalibrationAndReadBringsItBack()
         Dim Main As Form1 = StartForm1()
-        Dim Log As New StringWriter
-        Dim StandardError As TextWriter = Console.Error
-        Console.SetError(Log)
-        Try
-            Main.TextBoxDescription.Text = "Race"
-            Main.Advance1.Value = 2.5D
-            Main.Pv1Angle.Pv(3).Value = 64
-            Main.ButtonProgram.PerformClick()
-        Finally
-            Console.SetError(StandardError)
-        End Try
+        Main.TextBoxDescription.Text = "Race"
+        Main.Advance1.Value = 2.5D
+        Main.Pv1Angle.Pv(3).Value = 64
+        Dim Log As String = StandardErrorOf(AddressOf Main.ButtonProgram.PerformClick)
         Assert.Equal("ok", Main.LabelProgram.Text)
-        Assert.Contains("FTD2XX stand-in: APPLY_NEW_SETTINGS", Log.ToString())
+        Assert.Contains("FTD2XX stand-in: APPLY_NEW_SETTINGS", Log)
         Dim Programmed As String = Main.CollectCalibration()
         Main.TextBoxDescription.Text = "Street"
         Main.Advance1.Value = -1
@@ -78,15 +69,8 @@ Public Class ProgrammerLinkTests
     <Fact>
     Sub IgnitionTestSendsPulseWidthTest()
         Dim Main As Form1 = StartForm1()
-        Dim Log As New StringWriter
-        Dim StandardError As TextWriter = Console.Error
-        Console.SetError(Log)
-        Try
-            Main.ButtonIgnitionTest.PerformClick()
-        Finally
-            Console.SetError(StandardError)
-        End Try
-        Assert.Equal("FTD2XX stand-in: PULSE_WIDTH_TEST", Log.ToString().Trim())
+        Dim Log As String = StandardErrorOf(AddressOf Main.ButtonIgnitionTest.PerformClick)
+        Assert.Equal("FTD2XX stand-in: PULSE_WIDTH_TEST", Log.Trim())
         Assert.Equal(0, comErr)
     End Sub
 
