@@ -174,13 +174,17 @@ Partial Public Class Form1
         End With
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             strFilename = OpenFileDialog1.FileName
-            Dim SR As New StreamReader(strFilename)
-            CalibMemTxt = SR.ReadToEnd()
-            SR.Close()
-            SR = Nothing
+            ' A file that cannot be read (locked, no rights) is reported, and the text stays empty.
+            Try
+                Using SR As New StreamReader(strFilename)
+                    CalibMemTxt = SR.ReadToEnd()
+                End Using
+            Catch
+                MsgBox("Error!", , "Error!")
+            End Try
         End If
-        ' Cancelling the dialog or opening an empty file leaves the text empty, and nothing
-        ' changes.
+        ' Cancelling the dialog, a file that cannot be read or an empty file leaves the text
+        ' empty, and nothing changes.
         If CalibMemTxt.Length = 0 Then
             Exit Sub
         End If
@@ -215,7 +219,7 @@ Partial Public Class Form1
             Exit Sub
         End Try
         ' Must equal the device code 405 that Save writes into the DC field.
-        If CalibMemTxt.Substring(Ix, DataLength) <> 405 Then
+        If CalibMemTxt.Substring(Ix, DataLength) <> "405" Then
             MsgBox("Incompatible data!", , "Error!")
         Else
             Try
@@ -403,6 +407,7 @@ ReadDone:
             If comErr = 1 Then
                 LabelRead.BackColor = Color.Salmon
                 LabelRead.Text = "error"
+                EnableAllFunctions(True)
             Else
                 TextBoxDescription.Text = Description
                 TextBoxDescription.Select(0, 0)

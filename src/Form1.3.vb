@@ -701,12 +701,15 @@ Partial Public Class Form1
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
         ' memoryImage is the field that printDocument1_PrintPage draws. It holds the latest
-        ' capture until the next print.
+        ' capture until the next print, which disposes it.
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         ' Copies whatever is on screen over the form's bounds, title bar and border included. Any
         ' window lying on top of the form is captured with it.
         memoryGraphics.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
     End Sub
 
     Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles printDocument1.PrintPage

@@ -40,8 +40,7 @@ Partial Public Class Form1
 #Region "IgnitionControls"
 
     ''' <summary>
-    ''' Twelve is two ignition maps times three TPS bands times an Rpm and an Angle curve, which
-    ''' matches the twelve ClassDrawMap fields below.
+    ''' The points of each ignition map row: the most that NrIgnPointsMap1 and NrIgnPointsMap2 take.
     ''' </summary>
     Public Const NrOfIgnControls As Int32 = 12
 
@@ -65,6 +64,7 @@ Partial Public Class Form1
 
 #End Region
 
+    ''' <summary>The points of each PV map row.</summary>
 Public Const NrOfPvControls As Int32 = 8
 
 #Region "PVControls"
@@ -86,6 +86,7 @@ Public Const NrOfPvControls As Int32 = 8
 
 #End Region
 
+    ''' <summary>The points of each solenoid map row.</summary>
 Public Const NrOfSolControls As Int32 = 8
 
 #Region "SolenoidControls"

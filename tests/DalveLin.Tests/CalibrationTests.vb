@@ -1,3 +1,5 @@
+Imports System.IO
+
 Public Class CalibrationTests
 
     ''' <summary>Changes a setting on each tab and a value of each kind of map row.</summary>
@@ -55,6 +57,31 @@ Public Class CalibrationTests
         Assert.ThrowsAny(Of Exception)(Sub() Main.ShowCalibration(Before.Substring(0, 1048)))
         Assert.ThrowsAny(Of Exception)(Sub() Main.ShowCalibration("ZZ" & Before.Substring(2)))
         Assert.Equal(Before, Main.CollectCalibration())
+    End Sub
+
+    <Fact>
+    Sub SaveAsWritesAZeeFileThatOpenShowsAndUnreadableOrForeignFilesChangeNothing()
+        Dim Main As Form1 = StartForm1(False)
+        ChangeSettings(Main)
+        Main.TextBoxDescription.Text = "Race tune"
+        Dim Calibration As String = Main.CollectCalibration()
+        Dim Path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "dalvelin-test.zee")
+        File.Delete(Path)
+        Assert.Equal(0, AnswerDialogs(AddressOf Main.SaveToolStripMenuItem1.PerformClick, Path))
+        Dim Saved As String = File.ReadAllText(Path)
+        Assert.StartsWith("DN:PDCI-44V " & vbCrLf & "DC:405 " & vbCrLf & "D1:Race tune       " & vbCrLf & "ED:", Saved)
+        Main.ShowCalibration(New String("0"c, 1050))
+        Main.TextBoxDescription.Text = ""
+        Assert.Equal(0, AnswerDialogs(AddressOf Main.OpenToolStripMenuItem.PerformClick, Path))
+        Assert.Equal("Race tune       ", Main.TextBoxDescription.Text)
+        Assert.Equal(Calibration, Main.CollectCalibration())
+        Main.TextBoxDescription.Text = ""
+        Using Locked As New FileStream(Path, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Assert.Equal(1, AnswerDialogs(AddressOf Main.OpenToolStripMenuItem.PerformClick, Path))
+        End Using
+        File.WriteAllText(Path, Saved.Replace("DC:405 ", "DC:X05 "))
+        Assert.Equal(1, AnswerDialogs(AddressOf Main.OpenToolStripMenuItem.PerformClick, Path))
+        Assert.Equal("", Main.TextBoxDescription.Text)
     End Sub
 
     <Fact>

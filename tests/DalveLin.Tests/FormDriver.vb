@@ -52,6 +52,48 @@ Module FormDriver
         Return Log.ToString()
     End Function
 
+    ''' <summary>
+    ''' Runs Action while a timer answers the modal dialogs that it opens: a file dialog gets the
+    ''' path FileName in its name box and is accepted, a message box is closed. Returns how many
+    ''' message boxes came up.
+    ''' </summary>
+    Function AnswerDialogs(ByVal Action As Action, ByVal FileName As String) As Integer
+        Dim MessageBoxes As Integer = 0
+        Dim Answer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler Answer.Tick,
+            Sub()
+                For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                    If Dialog.Modal AndAlso Dialog.GetType().Assembly Is GetType(Form).Assembly Then
+                        Dim NameBox As ComboBox = NameBoxOf(Dialog)
+                        If NameBox Is Nothing Then
+                            MessageBoxes += 1
+                            Dialog.Close()
+                        Else
+                            NameBox.Text = FileName
+                            Dialog.AcceptButton.PerformClick()
+                        End If
+                    End If
+                Next
+            End Sub
+        Answer.Start()
+        Try
+            Action()
+        Finally
+            Answer.Dispose()
+        End Try
+        Return MessageBoxes
+    End Function
+
+    ''' <summary>The box of a file dialog that takes a typed name, or Nothing.</summary>
+    Private Function NameBoxOf(ByVal Parent As Control) As ComboBox
+        For Each Child As Control In Parent.Controls
+            If Child.GetType() Is GetType(ComboBox) AndAlso CType(Child, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then Return Child
+            Dim Found As ComboBox = NameBoxOf(Child)
+            If Found IsNot Nothing Then Return Found
+        Next
+        Return Nothing
+    End Function
+
     ''' <summary>A sensors file for the stand-in: rpm and TPS reading.</summary>
     Sub SetSensors(ByVal Rpm As Integer, ByVal TpsReading As Integer)
         Dim Path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "dalvelin-sensors.txt")
