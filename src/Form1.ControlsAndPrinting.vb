@@ -241,30 +241,30 @@ Partial Public Class Form1
     ''' Unlike the ignition handlers, DrawPvChart runs here even before LoadInit is True. Only
     ''' ManageControls is gated.
     ''' </summary>
-    Private Sub PvMap1Points_ValueChanged_1(sender As System.Object, e As System.EventArgs) Handles PvMap1Points.ValueChanged
+    Private Sub PvMap1Points_ValueChanged(sender As System.Object, e As System.EventArgs) Handles PvMap1Points.ValueChanged
         ManageControls()
         DrawPvChart()
     End Sub
 
-    Private Sub PvMap2Points_ValueChanged_1(sender As System.Object, e As System.EventArgs) Handles PvMap2Points.ValueChanged
-        ManageControls()
-        DrawPvChart()
-    End Sub
-
-
-    Private Sub PvMap3Points_ValueChanged_1(sender As System.Object, e As System.EventArgs) Handles PvMap3Points.ValueChanged
+    Private Sub PvMap2Points_ValueChanged(sender As System.Object, e As System.EventArgs) Handles PvMap2Points.ValueChanged
         ManageControls()
         DrawPvChart()
     End Sub
 
 
-
-    Private Sub PvMap4Points_ValueChanged_1(sender As System.Object, e As System.EventArgs) Handles PvMap4Points.ValueChanged
+    Private Sub PvMap3Points_ValueChanged(sender As System.Object, e As System.EventArgs) Handles PvMap3Points.ValueChanged
         ManageControls()
         DrawPvChart()
     End Sub
 
-    Private Sub PvMap5Points_ValueChanged_1(sender As System.Object, e As System.EventArgs) Handles PvMap5Points.ValueChanged
+
+
+    Private Sub PvMap4Points_ValueChanged(sender As System.Object, e As System.EventArgs) Handles PvMap4Points.ValueChanged
+        ManageControls()
+        DrawPvChart()
+    End Sub
+
+    Private Sub PvMap5Points_ValueChanged(sender As System.Object, e As System.EventArgs) Handles PvMap5Points.ValueChanged
         ManageControls()
         DrawPvChart()
     End Sub

@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Private Sub TextBoxDescription_Click(sender As System.Object, e As System.EventArgs) Handles TextBoxDescription.Click
         Dim result As DialogResult
         ' Only a non-empty description prompts. Cancel keeps the existing text.

@@ -8,8 +8,6 @@ Partial Public Class Form1
     Dim pageSetupDialog1 As New PageSetupDialog
     Dim strFilename As String = ""
 
-    Dim cnt As UInt32 = 0
-    Dim rxData(256) As Byte
     Dim LoadInit As Boolean = False
 
     Public Sub New()
@@ -22,47 +20,47 @@ Partial Public Class Form1
 
         Dim ClassDrawMap As New ClassDrawMap
         ' Each map is a row of RPM controls with its value row 20 pixels below. Ignition maps use
-        ' NrOfIgnControls points, while PV and solenoid maps use 8.
-        Ign1Tps3Rpm = CreateMapLine("rpm", GroupBoxIgnMap1Tps3, 7, 15, NrOfIgnControls)
-        Ign1Tps3Angle = CreateMapLine("angle", GroupBoxIgnMap1Tps3, 7, 15 + 20, NrOfIgnControls)
-        Ign1Tps2Rpm = CreateMapLine("rpm", GroupBoxIgnMap1Tps2, 7, 15, NrOfIgnControls)
-        Ign1Tps2Angle = CreateMapLine("angle", GroupBoxIgnMap1Tps2, 7, 15 + 20, NrOfIgnControls)
-        Ign1Tps1Rpm = CreateMapLine("rpm", GroupBoxIgnMap1Tps1, 7, 15, NrOfIgnControls)
-        Ign1Tps1Angle = CreateMapLine("angle", GroupBoxIgnMap1Tps1, 7, 15 + 20, NrOfIgnControls)
-        Ign2Tps3Rpm = CreateMapLine("rpm", GroupBoxIgnMap2Tps3, 7, 15, NrOfIgnControls)
-        Ign2Tps3Angle = CreateMapLine("angle", GroupBoxIgnMap2Tps3, 7, 15 + 20, NrOfIgnControls)
-        Ign2Tps2Rpm = CreateMapLine("rpm", GroupBoxIgnMap2Tps2, 7, 15, NrOfIgnControls)
-        Ign2Tps2Angle = CreateMapLine("angle", GroupBoxIgnMap2Tps2, 7, 15 + 20, NrOfIgnControls)
-        Ign2Tps1Rpm = CreateMapLine("rpm", GroupBoxIgnMap2Tps1, 7, 15, NrOfIgnControls)
-        Ign2Tps1Angle = CreateMapLine("angle", GroupBoxIgnMap2Tps1, 7, 15 + 20, NrOfIgnControls)
+        ' NrOfIgnControls points, PV maps NrOfPvControls and solenoid maps NrOfSolControls.
+        Ign1Tps3Rpm = CreateMapLine("rpm", GroupBoxIgnMap1Tps3, XpStart, YpStart, NrOfIgnControls)
+        Ign1Tps3Angle = CreateMapLine("angle", GroupBoxIgnMap1Tps3, XpStart, YpStart + 20, NrOfIgnControls)
+        Ign1Tps2Rpm = CreateMapLine("rpm", GroupBoxIgnMap1Tps2, XpStart, YpStart, NrOfIgnControls)
+        Ign1Tps2Angle = CreateMapLine("angle", GroupBoxIgnMap1Tps2, XpStart, YpStart + 20, NrOfIgnControls)
+        Ign1Tps1Rpm = CreateMapLine("rpm", GroupBoxIgnMap1Tps1, XpStart, YpStart, NrOfIgnControls)
+        Ign1Tps1Angle = CreateMapLine("angle", GroupBoxIgnMap1Tps1, XpStart, YpStart + 20, NrOfIgnControls)
+        Ign2Tps3Rpm = CreateMapLine("rpm", GroupBoxIgnMap2Tps3, XpStart, YpStart, NrOfIgnControls)
+        Ign2Tps3Angle = CreateMapLine("angle", GroupBoxIgnMap2Tps3, XpStart, YpStart + 20, NrOfIgnControls)
+        Ign2Tps2Rpm = CreateMapLine("rpm", GroupBoxIgnMap2Tps2, XpStart, YpStart, NrOfIgnControls)
+        Ign2Tps2Angle = CreateMapLine("angle", GroupBoxIgnMap2Tps2, XpStart, YpStart + 20, NrOfIgnControls)
+        Ign2Tps1Rpm = CreateMapLine("rpm", GroupBoxIgnMap2Tps1, XpStart, YpStart, NrOfIgnControls)
+        Ign2Tps1Angle = CreateMapLine("angle", GroupBoxIgnMap2Tps1, XpStart, YpStart + 20, NrOfIgnControls)
 
         ' Point labels go 3 pixels left of the RPM row and 17 pixels above it, e.g. y = 20 - 18 +
         ' 1 = 3 for an RPM row at 20.
-        ClassDrawMap.DrawPointLabel(GroupBoxPvMap1, 7 - 3, 20 - 18 + 1, 8)
-        Pv1Rpm = CreateMapLine("rpm", GroupBoxPvMap1, 7, 20, 8)
-        Pv1Angle = CreateMapLine("pv", GroupBoxPvMap1, 7, 20 + 20, 8)
-        ClassDrawMap.DrawPointLabel(GroupBoxPvMap2, 7 - 3, 20 - 18 + 1, 8)
-        Pv2Rpm = CreateMapLine("rpm", GroupBoxPvMap2, 7, 20, 8)
-        Pv2Angle = CreateMapLine("pv", GroupBoxPvMap2, 7, 20 + 20, 8)
-        ClassDrawMap.DrawPointLabel(GroupBoxPvMap3, 7 - 3, 20 - 18 + 1, 8)
-        Pv3Rpm = CreateMapLine("rpm", GroupBoxPvMap3, 7, 20, 8)
-        Pv3Angle = CreateMapLine("pv", GroupBoxPvMap3, 7, 20 + 20, 8)
-        ClassDrawMap.DrawPointLabel(GroupBoxPvMap4, 7 - 3, 20 - 18 + 1, 8)
-        Pv4Rpm = CreateMapLine("rpm", GroupBoxPvMap4, 7, 20, 8)
-        Pv4Angle = CreateMapLine("pv", GroupBoxPvMap4, 7, 20 + 20, 8)
-        ClassDrawMap.DrawPointLabel(GroupBoxPvMap5, 7 - 3, 20 - 18 + 1, 8)
-        Pv5Rpm = CreateMapLine("rpm", GroupBoxPvMap5, 7, 20, 8)
-        Pv5Angle = CreateMapLine("pv", GroupBoxPvMap5, 7, 20 + 20, 8)
+        ClassDrawMap.DrawPointLabel(GroupBoxPvMap1, XpStart - 3, 20 - 18 + 1, NrOfPvControls)
+        Pv1Rpm = CreateMapLine("rpm", GroupBoxPvMap1, XpStart, 20, NrOfPvControls)
+        Pv1Angle = CreateMapLine("pv", GroupBoxPvMap1, XpStart, 20 + 20, NrOfPvControls)
+        ClassDrawMap.DrawPointLabel(GroupBoxPvMap2, XpStart - 3, 20 - 18 + 1, NrOfPvControls)
+        Pv2Rpm = CreateMapLine("rpm", GroupBoxPvMap2, XpStart, 20, NrOfPvControls)
+        Pv2Angle = CreateMapLine("pv", GroupBoxPvMap2, XpStart, 20 + 20, NrOfPvControls)
+        ClassDrawMap.DrawPointLabel(GroupBoxPvMap3, XpStart - 3, 20 - 18 + 1, NrOfPvControls)
+        Pv3Rpm = CreateMapLine("rpm", GroupBoxPvMap3, XpStart, 20, NrOfPvControls)
+        Pv3Angle = CreateMapLine("pv", GroupBoxPvMap3, XpStart, 20 + 20, NrOfPvControls)
+        ClassDrawMap.DrawPointLabel(GroupBoxPvMap4, XpStart - 3, 20 - 18 + 1, NrOfPvControls)
+        Pv4Rpm = CreateMapLine("rpm", GroupBoxPvMap4, XpStart, 20, NrOfPvControls)
+        Pv4Angle = CreateMapLine("pv", GroupBoxPvMap4, XpStart, 20 + 20, NrOfPvControls)
+        ClassDrawMap.DrawPointLabel(GroupBoxPvMap5, XpStart - 3, 20 - 18 + 1, NrOfPvControls)
+        Pv5Rpm = CreateMapLine("rpm", GroupBoxPvMap5, XpStart, 20, NrOfPvControls)
+        Pv5Angle = CreateMapLine("pv", GroupBoxPvMap5, XpStart, 20 + 20, NrOfPvControls)
 
-        ClassDrawMap.DrawPointLabel(GroupBoxSolenoidTps3, 7 - 3, 31 - 18 + 1, 8)
-        SolTps3Rpm = CreateMapLine("rpm", GroupBoxSolenoidTps3, 7, 31, 8)
-        SolTps3Pw = CreateMapLine("pv", GroupBoxSolenoidTps3, 7, 31 + 20, 8)
-        ClassDrawMap.DrawPointLabel(GroupBoxSolenoidTps2, 7 - 3, 31 - 18 + 1, 8)
-        SolTps2Rpm = CreateMapLine("rpm", GroupBoxSolenoidTps2, 7, 31, 8)
-        SolTps2Pw = CreateMapLine("pv", GroupBoxSolenoidTps2, 7, 31 + 20, 8)
-        ClassDrawMap.DrawPointLabel(GroupBoxSolenoidTps1, 7 - 3, 31 - 18 + 1, 8)
-        SolTps1Rpm = CreateMapLine("rpm", GroupBoxSolenoidTps1, 7, 31, 8)
-        SolTps1Pw = CreateMapLine("pv", GroupBoxSolenoidTps1, 7, 31 + 20, 8)
+        ClassDrawMap.DrawPointLabel(GroupBoxSolenoidTps3, XpStart - 3, 31 - 18 + 1, NrOfSolControls)
+        SolTps3Rpm = CreateMapLine("rpm", GroupBoxSolenoidTps3, XpStart, 31, NrOfSolControls)
+        SolTps3Pw = CreateMapLine("pv", GroupBoxSolenoidTps3, XpStart, 31 + 20, NrOfSolControls)
+        ClassDrawMap.DrawPointLabel(GroupBoxSolenoidTps2, XpStart - 3, 31 - 18 + 1, NrOfSolControls)
+        SolTps2Rpm = CreateMapLine("rpm", GroupBoxSolenoidTps2, XpStart, 31, NrOfSolControls)
+        SolTps2Pw = CreateMapLine("pv", GroupBoxSolenoidTps2, XpStart, 31 + 20, NrOfSolControls)
+        ClassDrawMap.DrawPointLabel(GroupBoxSolenoidTps1, XpStart - 3, 31 - 18 + 1, NrOfSolControls)
+        SolTps1Rpm = CreateMapLine("rpm", GroupBoxSolenoidTps1, XpStart, 31, NrOfSolControls)
+        SolTps1Pw = CreateMapLine("pv", GroupBoxSolenoidTps1, XpStart, 31 + 20, NrOfSolControls)
 
         ManageControls()
         '--- Draw ignition charts ---
@@ -81,7 +79,7 @@ Partial Public Class Form1
     Private Sub SaveToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem1.Click
         Dim CalibData, DeviceIdent As String
         Dim Ix As UInt32
-        DeviceIdent = CStr(405UI)
+        DeviceIdent = "405"
         ' Every map is checked before any text is built. The first failing map stops the save and
         ' is named in the message.
         If ControlRpmPointsMap1() = 1 Then
@@ -154,7 +152,6 @@ Partial Public Class Form1
                 Dim SW As New StreamWriter(strFilename, False)
                 SW.Write(CalibData)
                 SW.Close()
-                SW = Nothing
             End If
         Catch
             MsgBox("Error!", , "Error!")
@@ -192,8 +189,8 @@ Partial Public Class Form1
             ' Files starting with "00:" use the older layout. Their "01:" field must read PDCI-44V
             ' before ConvertOldZee takes over, and the rest of this routine is skipped.
             If CalibMemTxt.Substring(0, 3) = "00:" Then
-                DataPosition = (GetDataPosition(CalibMemTxt, "01:", 0))
-                DataLength = (GetDataLength(CalibMemTxt, DataPosition))
+                DataPosition = GetDataPosition(CalibMemTxt, "01:", 0)
+                DataLength = GetDataLength(CalibMemTxt, DataPosition)
                 If CalibMemTxt.Substring(DataPosition, DataLength) <> "PDCI-44V" Then
                     MsgBox("Incompatible data!", , "Error!")
                     Exit Sub
@@ -250,7 +247,6 @@ Partial Public Class Form1
     Private Sub ButtonProgram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonProgram.Click
         Dim TextDevice As String = ""
         Dim IxWr As UInt32
-        Dim Ix As Byte
         Dim Temp(2048) As Byte
 
         ' Without a USB connection nothing is sent, but the progress bar is still hidden and
@@ -298,10 +294,8 @@ Partial Public Class Form1
             ProgressBar.Value = 0
             ProgressBar.Visible = True
 
-            Ix = 0
-
             ' write description
-            Dim StrDescriptionRd As String
+            Dim StrCalibrationRd As String
             ' The description is written and read back first. A mismatch sets comErr, and the
             ' calibration is then never written.
             WriteDescriptionToAvr(TextBoxDescription, 1008)
@@ -315,25 +309,25 @@ Partial Public Class Form1
                     ' first 9 pairs (18 characters) are skipped. IxWr runs from 0 to 515, so 516
                     ' bytes are taken: Temp(0) from characters 18-19 and Temp(515) from characters
                     ' 1048-1049.
-                    Temp(IxWr) = ConvertStrToDec(TextDevice.Substring((IxWr + 9) * 2, 2))
+                    Temp(IxWr) = ConvertStrToDec(TextDevice.Substring((IxWr + CalibrationStart) * 2, 2))
                     IxWr += 1
                 Loop While IxWr <= 515
                 LabelProgram.BackColor = Color.Khaki
                 LabelProgram.Text = "programming"
-                ' 9 and 525 bracket the 516 bytes taken above (9 + 516 = 525). Temp has 2049
-                ' entries, but only 0 to 515 are filled.
-                WriteEep(Temp, 9, 525, ProgressBar)
+                ' CalibrationStart (9) and CalibrationEnd (525) bracket the 516 bytes taken above
+                ' (9 + 516 = 525). Temp has 2049 entries, but only 0 to 515 are filled.
+                WriteEep(Temp, CalibrationStart, CalibrationEnd, ProgressBar)
 
                 If comErr <> 1 Then
                     LabelProgram.BackColor = Color.Gold
                     LabelProgram.Text = "verifying"
                     Application.DoEvents()
                     ' DoEvents lets the label repaint before the blocking read.
-                    StrDescriptionRd = ReadEep(0, 525, ProgressBar)
+                    StrCalibrationRd = ReadEep(0, CalibrationEnd, ProgressBar)
 
                     ' Compares characters 18 to 1049, which are the same 516 bytes that were
                     ' written. The first 9 bytes read from address 0 are not part of the check.
-                    If (TextDevice.Substring(18, 1032) = StrDescriptionRd.Substring(18, 1032)) Then
+                    If (TextDevice.Substring(18, 1032) = StrCalibrationRd.Substring(18, 1032)) Then
                         'Reading done correctly, calibration is stored in device (EEP)
                         AVR_ApplyNewSettings()
                     Else
@@ -363,7 +357,7 @@ SelectDescription:
     End Sub
 
     Private Sub ButtonRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRead.Click
-        Dim Ident As String
+        Dim SecondDescription As String
         Dim Description As String
         Dim Text As String = ""
         If ftConnectStatus <> 0 Then
@@ -374,8 +368,8 @@ SelectDescription:
             ' The same address is read twice. Differing results mean the link is not stable, and
             ' nothing is shown.
             Description = ReadDescriptionFromAvr(1008)
-            Ident = ReadDescriptionFromAvr(1008)
-            If Description <> Ident Then
+            SecondDescription = ReadDescriptionFromAvr(1008)
+            If Description <> SecondDescription Then
                 comErr = 1
             Else
                 ProgressBar.Value = 0
@@ -383,7 +377,7 @@ SelectDescription:
                 LabelRead.BackColor = Color.Khaki
                 LabelRead.Text = "reading"
                 Application.DoEvents()
-                Text = ReadEep(0, 525, ProgressBar)
+                Text = ReadEep(0, CalibrationEnd, ProgressBar)
                 If comErr = 1 Then
                     GoTo ReadDone
                 End If
@@ -393,7 +387,7 @@ SelectDescription:
 
                 ' A second full read must match the first; otherwise the data is treated as
                 ' unstable.
-                If (Text <> ReadEep(0, 525, ProgressBar)) Then
+                If (Text <> ReadEep(0, CalibrationEnd, ProgressBar)) Then
                     'Data not stable
                     comErr = 1
                 End If

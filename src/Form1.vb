@@ -1,41 +1,12 @@
-Imports System
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Drawing.Drawing2D
-Imports System.Drawing.Printing
-Imports System.Runtime
-Imports System.Runtime.InteropServices
-Imports System.Windows.Forms
-Imports System.Windows.Forms.Design
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Button
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.ProgressBar
-Imports System.Media
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports System.Runtime.Serialization.Formatters
-Imports System.Array
-Imports System.Windows.Forms.DataVisualization.Charting
-
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Dim memoryImage As Bitmap
 
-    ''' <summary>
-    ''' UInt32 fields start at 0 and cannot go negative. A subtraction that would go below zero
-    ''' raises OverflowException under the default checked arithmetic.
-    ''' </summary>
-    Dim data As UInt32
     Dim bW As UInt32
     Dim rxSize As UInt32
     Dim txSize As UInt32
-    Dim ftStatus As Byte
-
-    Dim ConnectTimerCnt As Byte
-
-    Public CalibrateGear As Byte
 
 #Region "IgnitionControls"
 
@@ -45,8 +16,7 @@ Partial Public Class Form1
     Public Const NrOfIgnControls As Int32 = 12
 
     ''' <summary>
-    ''' Each TPS band is a pair of curves, Rpm and Angle, declared next to each other. Both maps
-    ''' list Tps3 first.
+    ''' Each TPS band is a pair of curves, Rpm and Angle. Both maps list Tps3 first.
     ''' </summary>
     Public Ign1Tps3Rpm As ClassDrawMap
     Public Ign1Tps2Rpm As ClassDrawMap
