@@ -757,7 +757,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PrintIgnitionMapsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintIgnitionMapsToolStripMenuItem1.Click
+    Private Sub PrintIgnitionMapsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintIgnitionMapsToolStripMenuItem.Click
         ' The tab must be selected before printExecute, because its Refresh and capture print
         ' whatever tab is showing.
         TabControl1.SelectedTab = TabIgnMap1

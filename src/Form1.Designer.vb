@@ -27,11 +27,11 @@ Partial Class Form1
         Me.LabelProgram = New System.Windows.Forms.Label()
         Me.ButtonProgram = New System.Windows.Forms.Button()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
-        Me.TextBoxSoftwareVer = New System.Windows.Forms.Label()
+        Me.LabelSoftwareVer = New System.Windows.Forms.Label()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
-        Me.TextBoxAVRconnect = New System.Windows.Forms.Label()
+        Me.LabelAVRconnect = New System.Windows.Forms.Label()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
-        Me.TextBoxFTconnect = New System.Windows.Forms.Label()
+        Me.LabelFTconnect = New System.Windows.Forms.Label()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabIgnMap1 = New System.Windows.Forms.TabPage()
         Me.ChartIgnMap = New System.Windows.Forms.DataVisualization.Charting.Chart()
@@ -168,15 +168,15 @@ Partial Class Form1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.PageSetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PrintIgnitionMapsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrintToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrintIgnitionMapsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintPVMapsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintSolenoidOutoutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintMiscToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ConnectToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MonitorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
@@ -337,7 +337,7 @@ Partial Class Form1
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.TextBoxSoftwareVer)
+        Me.GroupBox4.Controls.Add(Me.LabelSoftwareVer)
         Me.GroupBox4.ForeColor = System.Drawing.SystemColors.WindowText
         Me.GroupBox4.Location = New System.Drawing.Point(465, 36)
         Me.GroupBox4.Name = "GroupBox4"
@@ -346,19 +346,19 @@ Partial Class Form1
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "Product Software ver."
         '
-        'TextBoxSoftwareVer
+        'LabelSoftwareVer
         '
-        Me.TextBoxSoftwareVer.BackColor = System.Drawing.Color.Gainsboro
-        Me.TextBoxSoftwareVer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TextBoxSoftwareVer.Location = New System.Drawing.Point(14, 20)
-        Me.TextBoxSoftwareVer.Name = "TextBoxSoftwareVer"
-        Me.TextBoxSoftwareVer.Size = New System.Drawing.Size(100, 20)
-        Me.TextBoxSoftwareVer.TabIndex = 21
-        Me.TextBoxSoftwareVer.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelSoftwareVer.BackColor = System.Drawing.Color.Gainsboro
+        Me.LabelSoftwareVer.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.LabelSoftwareVer.Location = New System.Drawing.Point(14, 20)
+        Me.LabelSoftwareVer.Name = "LabelSoftwareVer"
+        Me.LabelSoftwareVer.Size = New System.Drawing.Size(100, 20)
+        Me.LabelSoftwareVer.TabIndex = 21
+        Me.LabelSoftwareVer.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'GroupBox3
         '
-        Me.GroupBox3.Controls.Add(Me.TextBoxAVRconnect)
+        Me.GroupBox3.Controls.Add(Me.LabelAVRconnect)
         Me.GroupBox3.ForeColor = System.Drawing.SystemColors.WindowText
         Me.GroupBox3.Location = New System.Drawing.Point(331, 36)
         Me.GroupBox3.Name = "GroupBox3"
@@ -367,20 +367,20 @@ Partial Class Form1
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Product Connected"
         '
-        'TextBoxAVRconnect
+        'LabelAVRconnect
         '
-        Me.TextBoxAVRconnect.BackColor = System.Drawing.Color.Salmon
-        Me.TextBoxAVRconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TextBoxAVRconnect.Location = New System.Drawing.Point(14, 20)
-        Me.TextBoxAVRconnect.Name = "TextBoxAVRconnect"
-        Me.TextBoxAVRconnect.Size = New System.Drawing.Size(100, 20)
-        Me.TextBoxAVRconnect.TabIndex = 21
-        Me.TextBoxAVRconnect.Text = "not connected"
-        Me.TextBoxAVRconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelAVRconnect.BackColor = System.Drawing.Color.Salmon
+        Me.LabelAVRconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.LabelAVRconnect.Location = New System.Drawing.Point(14, 20)
+        Me.LabelAVRconnect.Name = "LabelAVRconnect"
+        Me.LabelAVRconnect.Size = New System.Drawing.Size(100, 20)
+        Me.LabelAVRconnect.TabIndex = 21
+        Me.LabelAVRconnect.Text = "not connected"
+        Me.LabelAVRconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.TextBoxFTconnect)
+        Me.GroupBox2.Controls.Add(Me.LabelFTconnect)
         Me.GroupBox2.ForeColor = System.Drawing.SystemColors.WindowText
         Me.GroupBox2.Location = New System.Drawing.Point(197, 36)
         Me.GroupBox2.Name = "GroupBox2"
@@ -389,16 +389,16 @@ Partial Class Form1
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Programmer"
         '
-        'TextBoxFTconnect
+        'LabelFTconnect
         '
-        Me.TextBoxFTconnect.BackColor = System.Drawing.Color.Salmon
-        Me.TextBoxFTconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TextBoxFTconnect.Location = New System.Drawing.Point(14, 20)
-        Me.TextBoxFTconnect.Name = "TextBoxFTconnect"
-        Me.TextBoxFTconnect.Size = New System.Drawing.Size(100, 20)
-        Me.TextBoxFTconnect.TabIndex = 21
-        Me.TextBoxFTconnect.Text = "not connected"
-        Me.TextBoxFTconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelFTconnect.BackColor = System.Drawing.Color.Salmon
+        Me.LabelFTconnect.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.LabelFTconnect.Location = New System.Drawing.Point(14, 20)
+        Me.LabelFTconnect.Name = "LabelFTconnect"
+        Me.LabelFTconnect.Size = New System.Drawing.Size(100, 20)
+        Me.LabelFTconnect.TabIndex = 21
+        Me.LabelFTconnect.Text = "not connected"
+        Me.LabelFTconnect.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'TabControl1
         '
@@ -2008,7 +2008,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ConnectToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.MonitorToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1264, 24)
@@ -2017,7 +2017,7 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.SaveToolStripMenuItem1, Me.ToolStripSeparator1, Me.PageSetupToolStripMenuItem, Me.ToolStripMenuItem1})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.ToolStripSeparator1, Me.PageSetupToolStripMenuItem, Me.PrintToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "File"
@@ -2028,11 +2028,11 @@ Partial Class Form1
         Me.OpenToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
         Me.OpenToolStripMenuItem.Text = "Open"
         '
-        'SaveToolStripMenuItem1
+        'SaveAsToolStripMenuItem
         '
-        Me.SaveToolStripMenuItem1.Name = "SaveToolStripMenuItem1"
-        Me.SaveToolStripMenuItem1.Size = New System.Drawing.Size(133, 22)
-        Me.SaveToolStripMenuItem1.Text = "Save As"
+        Me.SaveAsToolStripMenuItem.Name = "SaveAsToolStripMenuItem"
+        Me.SaveAsToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
+        Me.SaveAsToolStripMenuItem.Text = "Save As"
         '
         'ToolStripSeparator1
         '
@@ -2045,18 +2045,18 @@ Partial Class Form1
         Me.PageSetupToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
         Me.PageSetupToolStripMenuItem.Text = "Page Setup"
         '
-        'ToolStripMenuItem1
+        'PrintToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintIgnitionMapsToolStripMenuItem1, Me.PrintPVMapsToolStripMenuItem, Me.PrintSolenoidOutoutToolStripMenuItem, Me.PrintMiscToolStripMenuItem})
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(133, 22)
-        Me.ToolStripMenuItem1.Text = "Print"
+        Me.PrintToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintIgnitionMapsToolStripMenuItem, Me.PrintPVMapsToolStripMenuItem, Me.PrintSolenoidOutoutToolStripMenuItem, Me.PrintMiscToolStripMenuItem})
+        Me.PrintToolStripMenuItem.Name = "PrintToolStripMenuItem"
+        Me.PrintToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
+        Me.PrintToolStripMenuItem.Text = "Print"
         '
-        'PrintIgnitionMapsToolStripMenuItem1
+        'PrintIgnitionMapsToolStripMenuItem
         '
-        Me.PrintIgnitionMapsToolStripMenuItem1.Name = "PrintIgnitionMapsToolStripMenuItem1"
-        Me.PrintIgnitionMapsToolStripMenuItem1.Size = New System.Drawing.Size(189, 22)
-        Me.PrintIgnitionMapsToolStripMenuItem1.Text = "Print Ignition Maps"
+        Me.PrintIgnitionMapsToolStripMenuItem.Name = "PrintIgnitionMapsToolStripMenuItem"
+        Me.PrintIgnitionMapsToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
+        Me.PrintIgnitionMapsToolStripMenuItem.Text = "Print Ignition Maps"
         '
         'PrintPVMapsToolStripMenuItem
         '
@@ -2076,12 +2076,12 @@ Partial Class Form1
         Me.PrintMiscToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
         Me.PrintMiscToolStripMenuItem.Text = "Print Misc"
         '
-        'ConnectToolStripMenuItem
+        'MonitorToolStripMenuItem
         '
-        Me.ConnectToolStripMenuItem.AccessibleName = "Monitor"
-        Me.ConnectToolStripMenuItem.Name = "ConnectToolStripMenuItem"
-        Me.ConnectToolStripMenuItem.Size = New System.Drawing.Size(62, 20)
-        Me.ConnectToolStripMenuItem.Text = "Monitor"
+        Me.MonitorToolStripMenuItem.AccessibleName = "Monitor"
+        Me.MonitorToolStripMenuItem.Name = "MonitorToolStripMenuItem"
+        Me.MonitorToolStripMenuItem.Size = New System.Drawing.Size(62, 20)
+        Me.MonitorToolStripMenuItem.Text = "Monitor"
         '
         'AboutToolStripMenuItem
         '

@@ -76,7 +76,7 @@ Partial Public Class Form1
         LoadInit = True
     End Sub
 
-    Private Sub SaveToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem1.Click
+    Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
         Dim CalibData, DeviceIdent As String
         Dim Ix As UInt32
         DeviceIdent = "405"
@@ -464,24 +464,24 @@ AVRmon:
             If (ftConnectStatus = 0) Then
                 TabControl1.Enabled = False
                 FileToolStripMenuItem.Enabled = False
-                TextBoxFTconnect.BackColor = Color.Salmon
-                TextBoxFTconnect.Text = "not connected"
+                LabelFTconnect.BackColor = Color.Salmon
+                LabelFTconnect.Text = "not connected"
             End If
             If (ftConnectStatus = 1) Then
                 TabControl1.Enabled = True
                 FileToolStripMenuItem.Enabled = True
-                TextBoxFTconnect.BackColor = Color.LightGreen
-                TextBoxFTconnect.Text = "connected"
+                LabelFTconnect.BackColor = Color.LightGreen
+                LabelFTconnect.Text = "connected"
             End If
 
             If (avrConnectStatus = 0) Then
-                TextBoxAVRconnect.BackColor = Color.Salmon
-                TextBoxAVRconnect.Text = "not connected"
-                TextBoxSoftwareVer.BackColor = Color.Gainsboro
-                TextBoxSoftwareVer.Text = ""
+                LabelAVRconnect.BackColor = Color.Salmon
+                LabelAVRconnect.Text = "not connected"
+                LabelSoftwareVer.BackColor = Color.Gainsboro
+                LabelSoftwareVer.Text = ""
                 ButtonRead.Enabled = False
                 ButtonProgram.Enabled = False
-                ConnectToolStripMenuItem.Enabled = False
+                MonitorToolStripMenuItem.Enabled = False
                 AvrDeviceVerTxt = ""
                 AvrSoftwareVer = ""
                 LabelProgram.Text = "---"
@@ -491,22 +491,22 @@ AVRmon:
                 LabelRead.BackColor = Color.Gainsboro
             End If
             If (avrConnectStatus = 1) Then
-                TextBoxAVRconnect.BackColor = Color.SkyBlue
+                LabelAVRconnect.BackColor = Color.SkyBlue
                 ' Only a unit reporting PDCI-44V enables reading and programming.
                 If AvrDeviceVerTxt = "PDCI-44V" Then
-                    TextBoxAVRconnect.Text = AvrDeviceVerTxt
+                    LabelAVRconnect.Text = AvrDeviceVerTxt
                     ButtonRead.Enabled = True
                     ButtonProgram.Enabled = True
-                    ConnectToolStripMenuItem.Enabled = True
+                    MonitorToolStripMenuItem.Enabled = True
                 End If
                 If AvrDeviceVerTxt <> "PDCI-44V" Then
-                    TextBoxAVRconnect.Text = "not supported"
+                    LabelAVRconnect.Text = "not supported"
                     ButtonRead.Enabled = False
                     ButtonProgram.Enabled = False
-                    ConnectToolStripMenuItem.Enabled = False
+                    MonitorToolStripMenuItem.Enabled = False
                 End If
-                TextBoxSoftwareVer.BackColor = Color.SkyBlue
-                TextBoxSoftwareVer.Text = AvrSoftwareVer
+                LabelSoftwareVer.BackColor = Color.SkyBlue
+                LabelSoftwareVer.Text = AvrSoftwareVer
                 'Old software version
                 If AvrSoftwareVer.Substring(4, 2) < "31" Then
                     IgnitionTest.Visible = False
@@ -531,7 +531,7 @@ AVRmonErr:
             ButtonRead.Enabled = False
             TabControl1.Enabled = False
             FileToolStripMenuItem.Enabled = False
-            ConnectToolStripMenuItem.Enabled = False
+            MonitorToolStripMenuItem.Enabled = False
             AboutToolStripMenuItem.Enabled = False
             TextBoxDescription.Enabled = False
         End If
@@ -540,14 +540,14 @@ AVRmonErr:
             ButtonRead.Enabled = True
             TabControl1.Enabled = True
             FileToolStripMenuItem.Enabled = True
-            ConnectToolStripMenuItem.Enabled = True
+            MonitorToolStripMenuItem.Enabled = True
             AboutToolStripMenuItem.Enabled = True
             TextBoxDescription.Enabled = True
         End If
 
     End Sub
 
-    Private Sub ConnectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConnectToolStripMenuItem.Click
+    Private Sub MonitorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonitorToolStripMenuItem.Click
         FormMonitor.Show()
     End Sub
 

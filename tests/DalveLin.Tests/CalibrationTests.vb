@@ -67,7 +67,7 @@ Public Class CalibrationTests
         Dim Calibration As String = Main.CollectCalibration()
         Dim Path As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "dalvelin-test.zee")
         File.Delete(Path)
-        Assert.Equal(0, AnswerDialogs(AddressOf Main.SaveToolStripMenuItem1.PerformClick, Path))
+        Assert.Equal(0, AnswerDialogs(AddressOf Main.SaveAsToolStripMenuItem.PerformClick, Path))
         Dim Saved As String = File.ReadAllText(Path)
         Assert.StartsWith("DN:PDCI-44V " & vbCrLf & "DC:405 " & vbCrLf & "D1:Race tune       " & vbCrLf & "ED:", Saved)
         Main.ShowCalibration(New String("0"c, 1050))

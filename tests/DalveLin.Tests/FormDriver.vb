@@ -16,7 +16,7 @@ Module FormDriver
         avrConnectStatus = 0
         Dim Main As Form1 = Global.DalveLin.My.MyProject.Forms.Form1
         Main.Show()
-        If WaitForProduct Then WaitFor(Function() Main.TextBoxAVRconnect.Text = "PDCI-44V")
+        If WaitForProduct Then WaitFor(Function() Main.LabelAVRconnect.Text = "PDCI-44V")
         Return Main
     End Function
 

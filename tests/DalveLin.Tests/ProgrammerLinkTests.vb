@@ -3,11 +3,11 @@ Public Class ProgrammerLinkTests
     <Fact>
     Sub Timer1FindsTheProgrammerAndTheProduct()
         Dim Main As Form1 = StartForm1()
-        Assert.Equal("connected", Main.TextBoxFTconnect.Text)
-        Assert.Equal("PDCI-44V", Main.TextBoxAVRconnect.Text)
-        Assert.Equal("1.0.32", Main.TextBoxSoftwareVer.Text.Trim())
+        Assert.Equal("connected", Main.LabelFTconnect.Text)
+        Assert.Equal("PDCI-44V", Main.LabelAVRconnect.Text)
+        Assert.Equal("1.0.32", Main.LabelSoftwareVer.Text.Trim())
         Assert.True(Main.ButtonProgram.Enabled)
-        Assert.True(Main.ConnectToolStripMenuItem.Enabled)
+        Assert.True(Main.MonitorToolStripMenuItem.Enabled)
         Assert.True(Main.TabControl1.Enabled)
         Assert.True(Main.IgnitionTest.Visible)
         AvrSoftwareVer = "1.0.30  "
@@ -19,9 +19,9 @@ Public Class ProgrammerLinkTests
     Sub WithoutAProgrammerNothingConnects()
         Dim Main As Form1 = StartForm1(False)
         Environment.SetEnvironmentVariable("FTD2XX_STUB_ABSENT", "1")
-        WaitFor(Function() Main.TextBoxFTconnect.Text = "not connected")
+        WaitFor(Function() Main.LabelFTconnect.Text = "not connected")
         Pump(300)
-        Assert.Equal("not connected", Main.TextBoxAVRconnect.Text)
+        Assert.Equal("not connected", Main.LabelAVRconnect.Text)
         Assert.False(Main.TabControl1.Enabled)
         Assert.False(Main.FileToolStripMenuItem.Enabled)
         Assert.False(Main.ButtonRead.Enabled)
@@ -62,7 +62,7 @@ Public Class ProgrammerLinkTests
         Assert.Equal(1, comErr)
         Assert.Equal(Before, Main.CollectCalibration())
         Assert.Equal(New String("0"c, 1050), ReadEep(0, 525, Main.ProgressBar))
-        WaitFor(Function() Main.TextBoxFTconnect.Text = "not connected")
+        WaitFor(Function() Main.LabelFTconnect.Text = "not connected")
         ftHandle = Handle
     End Sub
 

@@ -4,7 +4,7 @@ Public Class WindowTests
     Sub MonitorShowsTheLiveValuesWhileOpen()
         Dim Main As Form1 = StartForm1()
         SetSensors(4200, 300)
-        Main.ConnectToolStripMenuItem.PerformClick()
+        Main.MonitorToolStripMenuItem.PerformClick()
         Dim Monitor As FormMonitor = Global.DalveLin.My.MyProject.Forms.FormMonitor
         WaitFor(Function() Monitor.LabelRpm.Text = "4200")
         Assert.Equal("300", Monitor.LabelTps.Text)
